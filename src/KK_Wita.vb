@@ -1,0 +1,70 @@
+Public Class KK_Wita
+
+    Private Sub Czytaj_cfg()
+        FF = FreeFile()
+        ' Fields are read strictly in sequence, so any change to the file layout must keep this
+        ' exact order of reads.
+        FileOpen(FF, Application.StartupPath & "\Config\TorviRix.cfg", OpenMode.Input)
+
+        'Tytuły wydruków
+        Nagl1 = LineInput(FF)
+        Nagl2 = LineInput(FF)
+        'Dane wstepne
+        Input(FF, Uklad)
+        ' Input takes only the first field, so this LineInput discards the rest of that line and
+        ' the next read starts on a fresh line.
+        robS = LineInput(FF)  'KształtSzalunków
+        Pchar = Czytaj_jlk(FF)  'Naciski statyczne granicznej
+        Pobl = Czytaj_jlk(FF)  'Obciążenie równomiernie 
+        Dlug = Czytaj_jlk(FF)  'Długość kaset
+        Wysok = Czytaj_jlk(FF) 'Wysokość kaset
+        Nazkas = LineInput(FF)  'Nazwa kasety
+        bu = Czytaj_jlk(FF)
+        hkas = Czytaj_jlk(FF)
+        t = Czytaj_jlk(FF)
+        'Dana materiałowe dna
+        Input(FF, Typdna)
+        robS = LineInput(FF)
+        ha = Czytaj_jlk(FF)  'Grubość 
+        L1 = Czytaj_jlk(FF)  'Granica plastyczności
+        L2 = Czytaj_jlk(FF)  'Wytrzymałość
+        e1s = Czytaj_jlk(FF) ' Współczynnik bezpieczeństwa
+        e2u = Czytaj_jlk(FF) 'Współczynnik bezpieczeństwa
+        'Dane materialowe pasa
+        Input(FF, nf)
+        robS = LineInput(FF)
+        Fs = Czytaj_jlk(FF)    'Wskaźnik wytrzymałości
+        Fp = Czytaj_jlk(FF)    'Pole przekroju poprzecznego
+        Input(FF, fy)
+        robS = LineInput(FF)
+        'Nazwy  plików na "Wyniki-Dane"
+        Nazwa_nsS = LineInput(FF)
+        Nazwa_nfS = LineInput(FF)
+        FileClose(FF)
+
+        TextBox1.Text = Nagl1  'Teraz tu
+        TextBox2.Text = Nagl2  'Teraz tu
+    End Sub
+
+    Private Sub btnDalej_Click(sender As Object, e As EventArgs) Handles btnDalej.Click
+        ' Edited titles are copied back before the input window opens, so they are saved with the
+        ' settings.
+        Nagl1 = TextBox1.Text   'Teraz tu
+        Nagl2 = TextBox2.Text   'Teraz tu
+        Dane.ShowDialog()
+        If Kontynuacja = False Then Zapisz_cfg() : Me.Close() Else Wyniki.ShowDialog()
+        ' Checked again after the results window closes, so leaving from there also saves the
+        ' settings.
+        If Kontynuacja = False Then Zapisz_cfg() : Me.Close()
+    End Sub
+
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
+        Zapisz_cfg()
+        Me.Close()
+    End Sub
+
+    Private Sub KK_Wita_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Czytaj_cfg()
+    End Sub
+
+End Class
