@@ -125,7 +125,7 @@ ErrSng:
         Print(FF, Nazkas & vbCrLf)
         Print(FF, Format(bu, "###0") & "   bu" & vbCrLf)
         Print(FF, Format(hkas, "###0.0") & "   hkas" & vbCrLf)
-        Print(FF, Format(t, "###0") & "   t" & vbCrLf)
+        Print(FF, Format(t, "###0.00") & "   t" & vbCrLf)
         Print(FF, Typdna & "   Typdna" & vbCrLf)
         Print(FF, Format(ha, "#0.00") & "   ha" & vbCrLf)
         Print(FF, Format(L1, "##0.00") & "   L1" & vbCrLf)
