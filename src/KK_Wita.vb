@@ -59,6 +59,8 @@ Public Class KK_Wita
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
+        Nagl1 = TextBox1.Text
+        Nagl2 = TextBox2.Text
         Zapisz_cfg()
         Me.Close()
     End Sub
