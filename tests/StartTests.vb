@@ -2,6 +2,13 @@ Public Class StartTests
     ReadOnly Ustawienia As String = Path.Combine(Application.StartupPath, "Config", "TorviRix.cfg")
 
     <Fact>
+    Sub Bez_klucza_start_przechodzi_w_wersje_demo()
+        Demover = False
+        Assert.Equal({"Nie ma klucza -> Wersja DEMO"}, Komunikaty(Sub() Sprawdz_ROCK()))
+        Assert.True(Demover)
+    End Sub
+
+    <Fact>
     Sub Powitanie_pokazuje_tytuly_z_ustawien_a_Koniec_zapisuje_zmienione()
         Dim Linie = File.ReadAllLines(Ustawienia)
         Using Okno As New KK_Wita
