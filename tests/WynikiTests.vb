@@ -1,5 +1,3 @@
-Imports System.Text
-
 Public Class WynikiTests
     ReadOnly Raport As String = Path.Combine(Application.StartupPath, "BP.wyd")
 
@@ -7,11 +5,11 @@ Public Class WynikiTests
     Function ZapiszRaport(Okno As Wyniki) As String()
         Przypadek1()
         ns = 25
-        kan = New StreamWriter(Raport, False, Encoding.Unicode)
+        kan = New StreamWriter(Raport, False, Text.Encoding.Unicode)
         GetType(Wyniki).GetMethod("RepDanych", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Okno, Nothing)
         Okno.Nozka()
         kan.Close()
-        Return File.ReadAllLines(Raport, Encoding.Unicode)
+        Return File.ReadAllLines(Raport, Text.Encoding.Unicode)
     End Function
 
     <Fact>
