@@ -114,7 +114,7 @@ Public Class Kaseta
             ' ca is the length of one inclined stiffener leg. For the trapezoidal types with ha =
             ' 3 and L2 - L1 = 8, ca = sqrt(9 + 16) = 5.
             Case Is < 3
-                ca = Math.Sqrt(ha ^ 2 + L1 ^ 2)
+                ca = Math.Sqrt(ha ^ 2 + 1 / 4 * L1 ^ 2)
             Case Else
                 ca = Math.Sqrt(ha ^ 2 + 1 / 4 * (L2 - L1) ^ 2)
         End Select
@@ -122,7 +122,7 @@ Public Class Kaseta
         Select Case Typdna
             Case 1
                 ' za is the first moment of the inclined legs divided by the total developed
-                ' width. For ha = 4, L1 = 3, ca = 5 and bu = 500: za = 40 / 514 ≈ 0.078.
+                ' width. For ha = 4, L1 = 6, ca = 5 and bu = 500: za = 40 / 508 ≈ 0.079.
                 za = 4 * ca * ha / 2 / (bu - 2 * L1 + 4 * ca)
                 Ja = 4 * (ca * ha ^ 2 / 12 +
                           ca * (ha / 2 - za) ^ 2) +

@@ -5,10 +5,10 @@ Public Class NosnLaczTests
     End Sub
 
     <Theory>
-    <InlineData(1, 1, "4", "3", "10", "3", 0.1301, 1.546, 8.4, 53.33, 6184, 33.6, 25, 0.667)>
-    <InlineData(2, 3, "8", "20", "60", "2", 4.587, 3.767, 5.333, 35.56, 22603, 32.0, 17, 1.0)>
+    <InlineData(1, 1, "4", "3", "10", "3", 4.272, 0.1115, 1.488, 8.4, 53.33, 5950, 33.6, 25, 0.667)>
+    <InlineData(2, 3, "8", "20", "60", "2", 21.54, 4.587, 3.767, 5.333, 35.56, 22603, 32.0, 17, 1.0)>
     Sub Laczniki_z_Kasety_licza_nosnosc_i_wracaja_z_ustawien(UkladK As Integer, Typ As Integer, h As String, L As String, LL As String, n As String,
-            Ja1 As Double, TvRd1_ As Double, TvRd2_ As Double, TvCd_ As Double, Vcr_ As Double, Vult_ As Double, ns_ As Integer, Wsp As Double)
+            ca_ As Double, Ja1 As Double, TvRd1_ As Double, TvRd2_ As Double, TvCd_ As Double, Vcr_ As Double, Vult_ As Double, ns_ As Integer, Wsp As Double)
         Przypadek1()
         Uklad = UkladK
         Typdna = Typ
@@ -28,7 +28,7 @@ Public Class NosnLaczTests
                                 End Sub)
         Assert.Empty(Teksty)
         Assert.True(Okno.IsDisposed)
-        Blisko(Ja1, Ja_1) : Blisko(TvRd1_, TvRd1) : Blisko(TvRd2_, TvRd2) : Blisko(TvCd_, TvCd)
+        Blisko(ca_, ca) : Blisko(Ja1, Ja_1) : Blisko(TvRd1_, TvRd1) : Blisko(TvRd2_, TvRd2) : Blisko(TvCd_, TvCd)
         Blisko(Vcr_, Vcr) : Blisko(Vult_, Vult) : Blisko(Wsp, Wsp_pion_poz)
         Assert.Equal(ns_, ns)
 
