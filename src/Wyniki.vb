@@ -316,7 +316,6 @@ L1:
         kan.WriteLine("3,5.," & NaszFor(Akty, "###0.0") & ",1,1.7,3.5,1.,0.,0,0,0,400,5")
         kan.WriteLine("Moment bezwładności szerokiego pasa Ja = " & Format(Ja, "#0.0000") & " cm")
         Wykladnik("4")
-        kan.WriteLine("Moment bezwładności szerokiego pasa Ja = " & Format(Ja, "#0.0000") & " cm")
         kan.WriteLine("3,," & NaszFor(Akty, "###0.0") & ",1,1.7,3.5,1.,0.,0,0,0,400,5")
         kan.WriteLine(",    Ja' = " & Format(Ja_1, "###0.00 mm"))
         Wykladnik("4")
@@ -443,6 +442,6 @@ L1:
     End Sub
 
     Private Sub ContentsToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim J1 As Integer = Shell("C:\Program Files (x86)\HTML Help Workshop\hhw.exe " & Application.StartupPath & "\Help\Help_NormaE.chm", AppWinStyle.NormalFocus, True, -1)
+        Dim J1 As Integer = Shell("C:\Program Files (x86)\HTML Help Workshop\hhw.exe """ & Application.StartupPath & "\Help\Help_NormaE.chm""", AppWinStyle.NormalFocus, True, -1)
     End Sub
 End Class
