@@ -6,41 +6,44 @@ Public Class KK_Wita
         ' exact order of reads.
         FileOpen(FF, Application.StartupPath & "\Config\TorviRix.cfg", OpenMode.Input)
 
-        'Tytuły wydruków
-        Nagl1 = LineInput(FF)
-        Nagl2 = LineInput(FF)
-        'Dane wstepne
-        Input(FF, Uklad)
-        ' Input takes only the first field, so this LineInput discards the rest of that line and
-        ' the next read starts on a fresh line.
-        robS = LineInput(FF)  'KształtSzalunków
-        Pchar = Czytaj_jlk(FF)  'Naciski statyczne granicznej
-        Pobl = Czytaj_jlk(FF)  'Obciążenie równomiernie 
-        Dlug = Czytaj_jlk(FF)  'Długość kaset
-        Wysok = Czytaj_jlk(FF) 'Wysokość kaset
-        Nazkas = LineInput(FF)  'Nazwa kasety
-        bu = Czytaj_jlk(FF)
-        hkas = Czytaj_jlk(FF)
-        t = Czytaj_jlk(FF)
-        'Dana materiałowe dna
-        Input(FF, Typdna)
-        robS = LineInput(FF)
-        ha = Czytaj_jlk(FF)  'Grubość 
-        L1 = Czytaj_jlk(FF)  'Granica plastyczności
-        L2 = Czytaj_jlk(FF)  'Wytrzymałość
-        e1s = Czytaj_jlk(FF) ' Współczynnik bezpieczeństwa
-        e2u = Czytaj_jlk(FF) 'Współczynnik bezpieczeństwa
-        'Dane materialowe pasa
-        Input(FF, nf)
-        robS = LineInput(FF)
-        Fs = Czytaj_jlk(FF)    'Wskaźnik wytrzymałości
-        Fp = Czytaj_jlk(FF)    'Pole przekroju poprzecznego
-        Input(FF, fy)
-        robS = LineInput(FF)
-        'Nazwy  plików na "Wyniki-Dane"
-        Nazwa_nsS = LineInput(FF)
-        Nazwa_nfS = LineInput(FF)
-        FileClose(FF)
+        Try
+            'Tytuły wydruków
+            Nagl1 = LineInput(FF)
+            Nagl2 = LineInput(FF)
+            'Dane wstepne
+            Input(FF, Uklad)
+            ' Input takes only the first field, so this LineInput discards the rest of that line and
+            ' the next read starts on a fresh line.
+            robS = LineInput(FF)  'KształtSzalunków
+            Pchar = Czytaj_jlk(FF)  'Naciski statyczne granicznej
+            Pobl = Czytaj_jlk(FF)  'Obciążenie równomiernie 
+            Dlug = Czytaj_jlk(FF)  'Długość kaset
+            Wysok = Czytaj_jlk(FF) 'Wysokość kaset
+            Nazkas = LineInput(FF)  'Nazwa kasety
+            bu = Czytaj_jlk(FF)
+            hkas = Czytaj_jlk(FF)
+            t = Czytaj_jlk(FF)
+            'Dana materiałowe dna
+            Input(FF, Typdna)
+            robS = LineInput(FF)
+            ha = Czytaj_jlk(FF)  'Grubość 
+            L1 = Czytaj_jlk(FF)  'Granica plastyczności
+            L2 = Czytaj_jlk(FF)  'Wytrzymałość
+            e1s = Czytaj_jlk(FF) ' Współczynnik bezpieczeństwa
+            e2u = Czytaj_jlk(FF) 'Współczynnik bezpieczeństwa
+            'Dane materialowe pasa
+            Input(FF, nf)
+            robS = LineInput(FF)
+            Fs = Czytaj_jlk(FF)    'Wskaźnik wytrzymałości
+            Fp = Czytaj_jlk(FF)    'Pole przekroju poprzecznego
+            Input(FF, fy)
+            robS = LineInput(FF)
+            'Nazwy  plików na "Wyniki-Dane"
+            Nazwa_nsS = LineInput(FF)
+            Nazwa_nfS = LineInput(FF)
+        Finally
+            FileClose(FF)
+        End Try
 
         TextBox1.Text = Nagl1  'Teraz tu
         TextBox2.Text = Nagl2  'Teraz tu
