@@ -65,7 +65,7 @@ On Error GoTo ErrSng
         ' Format(1.2, "#.#") yields "1.2" or "1,2" depending on the current culture, so d is 0 for
         ' a dot separator and 1 for a comma.
         If Mid(txtSng, 2, 1) = "." Then d = 0 Else d = 1
-        If Txt = "" Or txtSng = " " Then CzytajSng = 0 : WyjscieSng = False : Exit Function
+        If Txt = "" Or Txt = " " Then CzytajSng = 0 : WyjscieSng = False : Exit Function
         dl = Len(Txt)
         ' Every separator is swapped to the culture's sign so CSng can parse it; for example,
         ' "2,5" becomes "2.5" when the culture uses a dot.
