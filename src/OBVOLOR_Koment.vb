@@ -1,10 +1,4 @@
 Public Class OBVOLOR_Koment
-    Private Sub btnDalej_Click(sender As Object, e As EventArgs)
-        Nagl1 = TextBox1.Text
-        Nagl2 = TextBox2.Text
-        Me.Close()
-    End Sub
-
     Private Sub btnGuma2_Click(sender As Object, e As EventArgs) Handles btnGuma2.Click
         TextBox2.Text = ""
         ' Clears the shared line at once, before Next is pressed.
@@ -25,7 +19,7 @@ Public Class OBVOLOR_Koment
 
     End Sub
 
-    Private Sub btnDalej_Click_1(sender As Object, e As EventArgs) Handles btnDalej.Click
+    Private Sub btnDalej_Click(sender As Object, e As EventArgs) Handles btnDalej.Click
         Nagl1 = TextBox1.Text
         Nagl2 = TextBox2.Text
         Me.Close()
