@@ -20,7 +20,7 @@ Public Class Wyniki
         ' Wait=True blocks for up to 10000 ms. If the utility is still running when that time runs
         ' out, Shell returns its process ID instead of 0, and $a2.emf may not yet exist when it is
         ' opened below.
-        Dim J10 As Integer = Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
+        Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
         ' Wstawienie do PictureBox1 uchwytu EMF
         fss = New System.IO.FileStream(Application.StartupPath & "\$a2.emf", FileMode.Open, FileAccess.Read)
         PictureBox1.Image = Image.FromStream(fss)
@@ -32,7 +32,7 @@ Public Class Wyniki
         Print(1, "3,0.77,0.35, 0.5" & vbCrLf)
         Print(1, Application.StartupPath & "\BP.wyd" & vbCrLf)
         FileClose(1)
-        Dim JJ As Integer = Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
+        Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
     End Sub
 
     ''' <summary>
@@ -40,7 +40,6 @@ Public Class Wyniki
     ''' and leaves kan open, so RepDanych and ZapisUci_dlaW98 can append to it.
     ''' </summary>
     Public Sub Glowka()
-        Dim Ktore_bp As String = ""
         For i As Integer = 1 To 2
             ' False overwrites any earlier file. Unicode encoding keeps the Polish characters in
             ' the text lines.
@@ -271,7 +270,7 @@ L1:
         Print(1, Application.StartupPath & "\BP.wyd" & vbCrLf)
         Print(1, Application.StartupPath & "\BP1.wyd" & vbCrLf)
         FileClose(1)
-        Dim J2 As Integer = Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
+        Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
     End Sub
 
     Private Sub tbPrint_Click(sender As Object, e As EventArgs) Handles tbPrint.Click
@@ -281,7 +280,7 @@ L1:
         Print(1, Application.StartupPath & "\BP.wyd" & vbCrLf)
         Print(1, Application.StartupPath & "\BP1.wyd" & vbCrLf)
         FileClose(1)
-        Dim J2 As Integer = Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
+        Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
     End Sub
 
     Private Sub tbPrintW_Click(sender As Object, e As EventArgs) Handles tbPrintW.Click
@@ -291,7 +290,7 @@ L1:
         Print(1, Application.StartupPath & "\BP.wyd" & vbCrLf)
         Print(1, Application.StartupPath & "\BP1.wyd" & vbCrLf)
         FileClose(1)
-        Dim J2 As Integer = Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
+        Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
     End Sub
 
     ''' <summary>
@@ -408,7 +407,7 @@ L1:
         Print(1, Application.StartupPath & "\BP.wyd" & vbCrLf)
         FileClose(1)
         ZapisUci_dlaW98()
-        Dim J10 As Integer = Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
+        Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
         ' Wydruk powiększony
         FileOpen(1, Application.StartupPath & "\W_KK.txt", OpenMode.Output)
         ' Unlike Load, no second utility run follows. W_KK.txt is left holding this configuration.
@@ -429,7 +428,7 @@ L1:
         Print(1, Application.StartupPath & "\BP.wyd" & vbCrLf)
         FileClose(1)
         ZapisUci_dlaW98()
-        Dim J10 As Integer = Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
+        Shell("""" & Application.StartupPath & "\W98_prt.exe""  """ & Application.StartupPath & "\W_KK.txt""", AppWinStyle.Hide, True, 10000)
         ' Wydruk powiększony
         FileOpen(1, Application.StartupPath & "\W_KK.txt", OpenMode.Output)
         Print(1, "3,0.77,0.35, 0.5" & vbCrLf)
@@ -442,6 +441,6 @@ L1:
     End Sub
 
     Private Sub ContentsToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim J1 As Integer = Shell("C:\Program Files (x86)\HTML Help Workshop\hhw.exe """ & Application.StartupPath & "\Help\Help_NormaE.chm""", AppWinStyle.NormalFocus, True, -1)
+        Shell("C:\Program Files (x86)\HTML Help Workshop\hhw.exe """ & Application.StartupPath & "\Help\Help_NormaE.chm""", AppWinStyle.NormalFocus, True, -1)
     End Sub
 End Class
