@@ -72,7 +72,7 @@ Public Class Wyniki
             kan.WriteLine("3,149,8.0,1,2.5,5.0,1.,0.,0,0,0,400,5")
             kan.WriteLine("TARKAS")
             kan.WriteLine("3,152.,13.0,1,1.7,3.5,1.,0.,0,0,0,400,5")
-            kan.WriteLine("wer. 1.0.0")
+            kan.WriteLine("wer. " & wer)
             kan.WriteLine("3,145.,23.0,1,1.9,3.8,1.,0.,0,0,0,400,5")
             ' Drops the last three characters of TimeString to remove the seconds, e.g. "14:05:33"
             ' becomes "14:05".
