@@ -14,28 +14,28 @@ Public Class KK_Wita
             Input(FF, Uklad)
             ' Input takes only the first field, so this LineInput discards the rest of that line and
             ' the next read starts on a fresh line.
-            robS = LineInput(FF)  'KształtSzalunków
-            Pchar = Czytaj_jlk(FF)  'Naciski statyczne granicznej
-            Pobl = Czytaj_jlk(FF)  'Obciążenie równomiernie 
-            Dlug = Czytaj_jlk(FF)  'Długość kaset
-            Wysok = Czytaj_jlk(FF) 'Wysokość kaset
+            robS = LineInput(FF)
+            Pchar = Czytaj_jlk(FF)  'Obciążenie charakterystyczne
+            Pobl = Czytaj_jlk(FF)  'Obciążenie obliczeniowe
+            Dlug = Czytaj_jlk(FF)  'Długość ściany
+            Wysok = Czytaj_jlk(FF) 'Wysokość ściany
             Nazkas = LineInput(FF)  'Nazwa kasety
             bu = Czytaj_jlk(FF)
             hkas = Czytaj_jlk(FF)
             t = Czytaj_jlk(FF)
-            'Dana materiałowe dna
+            'Usztywnienia szerokiego pasa
             Input(FF, Typdna)
             robS = LineInput(FF)
-            ha = Czytaj_jlk(FF)  'Grubość 
-            L1 = Czytaj_jlk(FF)  'Granica plastyczności
-            L2 = Czytaj_jlk(FF)  'Wytrzymałość
-            e1s = Czytaj_jlk(FF) ' Współczynnik bezpieczeństwa
-            e2u = Czytaj_jlk(FF) 'Współczynnik bezpieczeństwa
-            'Dane materialowe pasa
+            ha = Czytaj_jlk(FF)  'Wysokość usztywnienia h'
+            L1 = Czytaj_jlk(FF)  'Szerokość L'
+            L2 = Czytaj_jlk(FF)  'Szerokość L''
+            e1s = Czytaj_jlk(FF) 'Rozstaw łączników e'
+            e2u = Czytaj_jlk(FF) 'Odległość łączników od szerokiego pasa e''
+            'Łączniki
             Input(FF, nf)
             robS = LineInput(FF)
-            Fs = Czytaj_jlk(FF)    'Wskaźnik wytrzymałości
-            Fp = Czytaj_jlk(FF)    'Pole przekroju poprzecznego
+            Fs = Czytaj_jlk(FF)    'Nośność łącznika środnika
+            Fp = Czytaj_jlk(FF)    'Nośność łącznika szerokiego pasa
             Input(FF, fy)
             robS = LineInput(FF)
             'Nazwy  plików na "Wyniki-Dane"
@@ -45,15 +45,15 @@ Public Class KK_Wita
             FileClose(FF)
         End Try
 
-        TextBox1.Text = Nagl1  'Teraz tu
-        TextBox2.Text = Nagl2  'Teraz tu
+        TextBox1.Text = Nagl1
+        TextBox2.Text = Nagl2
     End Sub
 
     Private Sub btnDalej_Click(sender As Object, e As EventArgs) Handles btnDalej.Click
         ' Edited titles are copied back before the input window opens, so they are saved with the
         ' settings.
-        Nagl1 = TextBox1.Text   'Teraz tu
-        Nagl2 = TextBox2.Text   'Teraz tu
+        Nagl1 = TextBox1.Text
+        Nagl2 = TextBox2.Text
         Dane.ShowDialog()
         If Kontynuacja = False Then Zapisz_cfg() : Me.Close() Else Wyniki.ShowDialog()
         ' Checked again after the results window closes, so leaving from there also saves the

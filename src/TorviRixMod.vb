@@ -1,16 +1,16 @@
 Module TorviRixMod
     Public Kontynuacja As Boolean   'czy przechodzi TK do TorviRix
-    Public WyjscieSng As Boolean 'po cResult
+    Public WyjscieSng As Boolean 'False, gdy CzytajSng nie odczytał liczby
     Public Const E = 210000
     Public Const alfa = 2000
     Public Const wer As String = "1.0.0"
     Public Demover As Boolean
     Public KomentS As String = ""
     Public FF As Integer    'Plik Do Config
-    Public fb As Integer    'branch
-    Public fy As Integer   'przekroj mocny
-    Public nf As Integer   'kasownik pola naprezen gumy
-    Public ns As Integer    'numer stali
+    Public fb As Integer    'wytrzymałość stali na rozciąganie [MPa]
+    Public fy As Integer   'granica plastyczności stali [MPa]
+    Public nf As Integer   'liczba łączników na szerokim pasie kasety
+    Public ns As Integer    'liczba łączników środnika wzdłuż kasety
 
     Public Typdna As Integer
     Public Uklad As Integer
