@@ -98,8 +98,6 @@ Public Class Kaseta
         ElseIf 8 * ha > hkas Then
             MsgBox("Wysokość usztywnienia h' > 1/8 głębokości kasety", MsgBoxStyle.Critical, "UWAGA !")
             Kontynuacja = False
-        Else
-
         End If
     End Sub
 
